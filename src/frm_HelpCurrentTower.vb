@@ -1,0 +1,6 @@
+''' <summary>
+''' Help window whose text and icon come from this form's resources.
+''' </summary>
+Public Class frm_HelpCurrentTower
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frm_InputNew
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_FLE1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Capacity As System.Windows.Forms.Label
+    Friend WithEvents lbl_FLE_YN1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_CompType As System.Windows.Forms.Label
+    Friend WithEvents fra_Chiller5 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbo_Age5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Capacity5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE_YN5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Compressor5 As System.Windows.Forms.ComboBox
+    Friend WithEvents fra_Chiller4 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbo_Age4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Capacity4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE_YN4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Compressor4 As System.Windows.Forms.ComboBox
+    Friend WithEvents fra_Chiller3 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbo_Age3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Capacity3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE_YN3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Compressor3 As System.Windows.Forms.ComboBox
+    Friend WithEvents fra_Chiller2 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbo_Age2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Capacity2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE_YN2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Compressor2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmd_Chillers_OK As System.Windows.Forms.Button
+    Friend WithEvents fra_Chiller1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbo_Age1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Capacity1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_FLE_YN1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_Compressor1 As System.Windows.Forms.ComboBox
+    Friend WithEvents txt_NGCost As System.Windows.Forms.TextBox
+    Friend WithEvents txt_ElecCost As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_NG2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_NG1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Elec2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Elec1 As System.Windows.Forms.Label
+    Friend WithEvents cmd_OpSchedule As System.Windows.Forms.Button
+    Friend WithEvents cmd_Exit As System.Windows.Forms.Button
+    Friend WithEvents cmd_Restart As System.Windows.Forms.Button
+    Friend WithEvents cmd_ReturnWO As System.Windows.Forms.Button
+    Friend WithEvents fra_AirCooled As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_OADT2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_indoor2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_AirFollow2 As System.Windows.Forms.Label
+    Friend WithEvents cbo_AirFollow As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_indoor As System.Windows.Forms.ComboBox
+    Friend WithEvents cbo_AC_Source As System.Windows.Forms.ComboBox
+End Class
