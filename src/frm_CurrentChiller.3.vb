@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class frm_CurrentChiller
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_CurrentChiller_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Friend Sub frm_CurrentChiller_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' When the data came from a saved file, its name is appended to the window title.
         If SavedData_YN = "Yes" Then Text = Text & " : " & SavedDataFileName
 

@@ -7,7 +7,7 @@ Public Class frm_CurrentPump
     Dim found() As Control
     Dim tempcont As String
 
-    Private Sub frm_CurrentPump_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Friend Sub frm_CurrentPump_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' ***************************************************
         ' **** Display Saved Data Filename in Form Title ****

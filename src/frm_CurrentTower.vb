@@ -27,7 +27,7 @@ Public Class frm_CurrentTower
 
     Private txt_WB() As Single
 
-    Private Sub frm_CurrentTower_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Friend Sub frm_CurrentTower_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If SavedData_YN = "Yes" Then Text = Text & " : " & SavedDataFileName
 

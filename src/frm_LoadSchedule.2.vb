@@ -6,7 +6,7 @@ Partial Public Class frm_LoadSchedule
     ''' depends on NC and Chiller_YN, and the text boxes are filled from the arrays only when a data
     ''' file was loaded.
     ''' </summary>
-    Private Sub frm_LoadSchedule_Load(sender As Object, e As EventArgs)
+    Private Sub frm_LoadSchedule_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim i As Integer
         Dim LocalMonth As String
         Dim ControlsNamed() As Control

@@ -35,6 +35,7 @@ Partial Public Class frm_Output
         ' OUTPUTDATA subfolder is looked up relative to it.
         DataFilePath = Directory.GetCurrentDirectory
         Try
+            ExportToTextFile()
             sourceFile = DataFilePath & "\OUTPUTDATA\" & FileName
             If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 destinationFile = SaveFileDialog.FileName
@@ -296,7 +297,7 @@ Partial Public Class frm_Output
         frm_SystemGraphicOutput.Visible = True
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         frm_HelpOutput.Visible = True
     End Sub
     Private Sub cmd_ShowEnergyCostGraphic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_ShowEnergyCostGraphic.Click

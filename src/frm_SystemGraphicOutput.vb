@@ -15,6 +15,10 @@ Public Class frm_SystemGraphicOutput
     ''' Load, so values must be in place before Show.
     ''' </summary>
     Private Sub frm_SystemGraphicOutput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim Compressor1 As String = Compressor(0), Compressor2 As String = Compressor(1), Compressor3 As String = Compressor(2), Compressor4 As String = Compressor(3), Compressor5 As String = Compressor(4)
+        Dim Capacity1 As Single = Capacity(0), Capacity2 As Single = Capacity(1), Capacity3 As Single = Capacity(2), Capacity4 As Single = Capacity(3), Capacity5 As Single = Capacity(4)
+        Dim FLE_YN1 As String = FLE_YN(0), FLE_YN2 As String = FLE_YN(1), FLE_YN3 As String = FLE_YN(2), FLE_YN4 As String = FLE_YN(3), FLE_YN5 As String = FLE_YN(4)
+        Dim FLE1 As Single = FLE(0), FLE2 As Single = FLE(1), FLE3 As Single = FLE(2), FLE4 As Single = FLE(3), FLE5 As Single = FLE(4)
 
         'Show Chilled Water Properties 
         txt_CHWT.Text = "CHWT = " & CHWT & " F"
