@@ -148,7 +148,7 @@ Public Class frm_DefineChiller
 
             ' This overwrites any chiller of the same name. If the USERCHILLER folder is missing,
             ' the error message is shown.
-            Using sw As IO.StreamWriter = New IO.StreamWriter(Curpath & "\USERCHILLER\" & filename & ".TXT")
+            Using sw As IO.StreamWriter = New IO.StreamWriter(Curpath & "\USERCHILLER\" & filename & ".txt")
 
                 sw.WriteLine("Compressor" & vbTab & cbo_CompressorType.Text)
                 ' The values written come from the last graph click, not from the text boxes as

@@ -163,7 +163,7 @@ Public Class frm_WeatherUpload
 
         Try
             Dim tempNewfilename As String = txt_LocationName.Text
-            Using outfile As New StreamWriter(path + "\WEATHER\" + tempNewfilename + ".TXT")
+            Using outfile As New StreamWriter(path + "\WEATHER\" + tempNewfilename + ".txt")
                 For counter As Integer = 1 To 8790                          'write to new file (extra line in the original data)
                     If counter < 31 Then
                         outfile.WriteLine(CStr(0) + vbTab + CStr(0) + vbTab + CStr(0) + vbTab + CStr(0) + vbTab + CStr(0))  'missing data, set to 0
