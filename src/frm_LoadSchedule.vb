@@ -83,7 +83,7 @@ Partial Public Class frm_LoadSchedule
     ''' check. It starts at 0.
     ''' </summary>
     Dim ExitYN As Integer
-    Dim Time_0To100 As Integer()
+    Dim Time_0To100(10) As Integer
 
     Dim combinearray As String()
     ''' <summary>
@@ -91,7 +91,7 @@ Partial Public Class frm_LoadSchedule
     ''' size or order, other code depends on that staying the same.
     ''' </summary>
     Public txt_Time_0 As String()
-    Public totalload As Integer()
+    Public totalload(11) As Integer
 
     ''' <summary>
     ''' TotalLoadOK is a String rather than a Boolean, so any test on it compares exact text,

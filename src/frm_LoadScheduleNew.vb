@@ -158,7 +158,7 @@ Partial Public Class frm_LoadScheduleNew
     ''' None of the arrays here are given bounds, so each stays Nothing until ReDim sizes it.
     ''' Indexing one before that throws a NullReferenceException.
     ''' </summary>
-    Dim Time_0To100() As Integer
+    Dim Time_0To100(10) As Integer
     Dim combinearray() As String
     ''' <summary>
     ''' This field, totalload and TotalLoadOK are Public. Any code holding this form instance can
@@ -170,7 +170,7 @@ Partial Public Class frm_LoadScheduleNew
     ''' Matching the month indexes 0 to 11 used by the frames above takes an upper bound of 11,
     ''' which is twelve entries.
     ''' </summary>
-    Public totalload() As Integer ' total load for each month of the year
+    Public totalload(11) As Integer ' total load for each month of the year
     ''' <summary>
     ''' This is held as a String rather than a Boolean, so any check on it compares text, and the
     ''' comparison must use exactly the same text that was stored.
