@@ -200,7 +200,7 @@ Partial Public Class frm_LoadScheduleNew
 
     Sub VerifyTotalLoads()
         'Forces the load to equal 100%
-        For kMonth = 1 To 11
+        For kMonth = 0 To 11
             ' Reuses AddLoads, so the totals are rebuilt from the arrays of Cindex rather than
             ' read from the boxes; SenderMonthNum is left at the last month checked.
             SenderMonthNum = kMonth

@@ -92,6 +92,7 @@ Partial Public Class frm_Output
 
         ' Engine-driven chillers use natural gas (MMBtu); the others electricity (kWh).
         Dim ChillerkWh, ChillerMMBtu As Double
+        Dim GasChiller As Boolean = False
         For Chiller = 0 To 4
             found = Controls.Find("fra_Chiller" & Chiller, True)
             found(0).Visible = Chiller < NC_Old
@@ -102,11 +103,17 @@ Partial Public Class frm_Output
             If Chiller < NC_Old Then
                 If Old_Compressor(Chiller) = "NG Engine" Or Old_Compressor(Chiller) = "NG Engine w/ HR" Then
                     ChillerMMBtu = ChillerMMBtu + Old_EnergyTotal(Chiller)
+                    GasChiller = True
                 Else
                     ChillerkWh = ChillerkWh + Old_EnergyTotal(Chiller)
                 End If
             End If
         Next
+        txt_ChillerMMBtuTotal.Visible = GasChiller
+        txt_ChillerMMBtuCostTotal.Visible = GasChiller
+        lbl_ChillerMMBtu.Visible = GasChiller
+        txt_MMBtuTotal.Visible = GasChiller
+        lbl_TotalMMBtu.Visible = GasChiller
 
         txt_ChillerkWhTotal.Text = Format(ChillerkWh, "#,##0")
         txt_ChillerkWhCostTotal.Text = FormatCurrency(ChillerkWh * ElecCost, 0)

@@ -5,7 +5,7 @@ Partial Public Class frm_ProposedChiller
     ''' Fills each chiller frame from the shared result arrays for the first NC chillers. It also
     ''' switches the unit labels to suit each chiller's drive type.
     ''' </summary>
-    Private Sub frm_ProposedChiller_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Friend Sub frm_ProposedChiller_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         If (SavedData_YN = "Yes") Then
             MyBase.Text = MyBase.Text & " : " & SavedDataFileName

@@ -14,7 +14,7 @@ Public Class frm_ProposedPump
     ''' Visibility is set first, then the text is filled, then PumpEnergyTotal is computed from the
     ''' flow and cooling choices.
     ''' </summary>
-    Private Sub frm_ProposedPump_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Friend Sub frm_ProposedPump_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '/////////////////////////////////////////////////////////////////////////////////////////////////////
         'Check Text at top of form and if Saved Data Set was opened load add file name

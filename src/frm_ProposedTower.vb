@@ -21,7 +21,7 @@ Public Class frm_ProposedTower
     Dim Bin85 As Single
     Dim txt_WB() As Single
 
-    Private Sub frm_ProposedTower_Load(ByVal sender As System.Object, _
+    Friend Sub frm_ProposedTower_Load(ByVal sender As System.Object, _
                                       ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The loaded file's name is appended to the caption only when saved data is in use.
