@@ -33,11 +33,15 @@ Public MustInherit Class Screens
         Messages.Clear()
         Answer = DialogResult.OK
         PickFile = Nothing
-        RerunningFromOutput = False
-        FirstTimeChiller = 0
-        FirstTimePump = 0
+        ' Each test starts with the globals of a fresh start of the program.
+        For Each Shared_ In GetType(Variables).GetFields()
+            If Shared_.FieldType.IsArray Then
+                Array.Clear(CType(Shared_.GetValue(Nothing), Array), 0, CType(Shared_.GetValue(Nothing), Array).Length)
+            Else
+                Shared_.SetValue(Nothing, Nothing)
+            End If
+        Next
         WeatherLoaded = "No"
-        frm_SavingsMeasuresVisited_YN = Nothing
         Watcher = New Timer With {.Interval = 20}
         Watcher.Start()
     End Sub
@@ -111,6 +115,22 @@ Public MustInherit Class Screens
     ''' on to the Operating Schedule.
     ''' </summary>
     Protected Sub EnterSystem(Cool As String, Chillers As Integer, Optional Location As String = "Sample")
+        Dim Input = EnterPlant(Cool, Chillers, Location)
+        For Chiller = 1 To Chillers
+            Choose(CType(Input.Controls.Find("cbo_Compressor" & Chiller, True)(0), ComboBox), If(Cool = "Water-Cooled", "Centrifugal", "Reciprocating"))
+            Choose(CType(Input.Controls.Find("cbo_FLE_YN" & Chiller, True)(0), ComboBox), "No")
+            Choose(CType(Input.Controls.Find("cbo_Capacity" & Chiller, True)(0), ComboBox), "200")
+            Choose(CType(Input.Controls.Find("cbo_Age" & Chiller, True)(0), ComboBox), "5")
+        Next
+        Input.cmd_Chillers_OK.PerformClick()
+        Enter(Input.txt_ElecCost, "0.1")
+        Enter(Input.txt_NGCost, "6")
+        Input.cmd_OpSchedule.PerformClick()
+        Settle()
+    End Sub
+
+    ''' <summary>The Input Screen up to the chiller frames.</summary>
+    Protected Function EnterPlant(Cool As String, Chillers As Integer, Optional Location As String = "Sample") As frm_Input
         Dim Input = Forms.frm_Input
         Input.Show()
         Settle()
@@ -148,18 +168,8 @@ Public MustInherit Class Screens
             Choose(Input.cbo_CWMotorEff, "90")
         End If
         Input.cmd_Pump_OK.PerformClick()
-        For Chiller = 1 To Chillers
-            Choose(CType(Input.Controls.Find("cbo_Compressor" & Chiller, True)(0), ComboBox), If(Cool = "Water-Cooled", "Centrifugal", "Reciprocating"))
-            Choose(CType(Input.Controls.Find("cbo_FLE_YN" & Chiller, True)(0), ComboBox), "No")
-            Choose(CType(Input.Controls.Find("cbo_Capacity" & Chiller, True)(0), ComboBox), "200")
-            Choose(CType(Input.Controls.Find("cbo_Age" & Chiller, True)(0), ComboBox), "5")
-        Next
-        Input.cmd_Chillers_OK.PerformClick()
-        Enter(Input.txt_ElecCost, "0.1")
-        Enter(Input.txt_NGCost, "6")
-        Input.cmd_OpSchedule.PerformClick()
-        Settle()
-    End Sub
+        Return Input
+    End Function
 
     ''' <summary>
     ''' Weekdays 0800 to 1700 in every month, the same load for all months and chillers: half the
