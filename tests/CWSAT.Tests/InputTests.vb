@@ -3,6 +3,17 @@ Public Class InputTests
     Inherits Screens
 
     <Test>
+    Public Sub IntroductionContinuesToTheInputScreen()
+        Dim Intro = Forms.frm_Intro
+        Intro.Show()
+        Assert.That(Intro.lbl_Description.Text, [Is].Not.Empty)
+        Intro.cmd_Enter.PerformClick()
+        Settle()
+        Assert.That(Forms.frm_Input.Visible And Not Intro.Visible, [Is].True)
+        Assert.That(Forms.frm_Input.txt_Location.Items.Contains("Sample"), [Is].True)
+    End Sub
+
+    <Test>
     Public Sub EntriesLandInTheGlobalsTheCalculationReads()
         Dim Input = Forms.frm_Input
         Input.Show()
