@@ -79,8 +79,9 @@ Partial Public Class frm_Input
                 FLE(Chiller - 1) = found(0).Text
             End If
 
-            ' Worked out afresh each time: frm_CallChiller moves some indices onto its table rows
-            ' during a calculation, so an index left from an earlier run would be moved twice.
+            ' Worked out afresh each time: the row depends on the compressor, the cooling type and
+            ' whether the full-load efficiency is known, which may have changed since the capacity
+            ' was chosen.
             Capacity_Index(Chiller - 1) = GetCapacityIndex(Chiller)
         Next
 
