@@ -967,10 +967,10 @@ Public Class frm_Calculate_V21
                         EffMult = 1 + (-0.0282 * CWTVar ^ 2 - 2.0172 * CWTVar) / 100
 
                         'NG ENGINE DRIVEN CHANGE TO BOTH CHWT AND CWT WITH 1% CHANGES IN EFFICIENCY
-                    ElseIf Compressor(Chiller) = "NG Engine" Or Compressor(Chiller) = "NG Engine w/ HR" And CWTVar >= 0 Then
+                    ElseIf (Compressor(Chiller) = "NG Engine" Or Compressor(Chiller) = "NG Engine w/ HR") And CWTVar >= 0 Then
                         EffMult = 1 + (0.0014 * CWTVar ^ 2 - 0.4363 * CWTVar) / 100
 
-                    ElseIf Compressor(Chiller) = "NG Engine" Or Compressor(Chiller) = "NG Engine w/ HR" And CWTVar < 0 Then
+                    ElseIf (Compressor(Chiller) = "NG Engine" Or Compressor(Chiller) = "NG Engine w/ HR") And CWTVar < 0 Then
                         EffMult = 1 + (-0.0014 * CWTVar ^ 2 - 0.4363 * CWTVar) / 100
 
                         'CUSTOM CENTRIFUGAL CHANGES TO BOTH CHWT AND CWT WITH 1% CHANGES IN EFFICIENCY
