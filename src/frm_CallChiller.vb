@@ -975,7 +975,7 @@ Public Class frm_CallChiller
         Variables.Array_GECData(9, 5) = 12.8
         Variables.Array_GECData(9, 6) = -27.6
         Variables.Array_GECData(9, 7) = 16.26
-        Variables.Array_GECData(9, 8) = -0.11
+        Variables.Array_GECData(9, 8) = 0.11
         Variables.Array_GECData(10, 1) = 250
         Variables.Array_GECData(10, 2) = 1.27
         Variables.Array_GECData(10, 3) = 0
