@@ -288,6 +288,7 @@ Public Class frm_CallSchedule
 
         OldStop = 0
         For MonthNum = 0 To 11
+            OldStop = 0
             For HourNum = 1 To 24
                 ' Each hour-of-day temperature is repeated once per operating hour. Math.Round
                 ' sends halves to the even number, so 2.5 gives 2 copies and 5.95 gives 6.
@@ -296,18 +297,22 @@ Public Class frm_CallSchedule
                     Variables.DBOp_Month(MonthNum, Counter) = Variables.DB(MonthNum, HourNum)
                     Variables.WBOp_Month(MonthNum, Counter) = Variables.WB(MonthNum, HourNum)
                 Next
-                'Put OldStop back to zero for the next time Db and WB are run through
-                OldStop = 0
+                'Carry OldStop on to the next hour of the month
+                OldStop = NewStop
             Next
-            MonthStop(MonthNum) = Counter
+            MonthStop(MonthNum) = NewStop
         Next
 
         For MonthNum = 0 To 11
+            For BinNum = 30 To 120
+                Variables.Monthly_DB(MonthNum, BinNum) = 0
+                Variables.Monthly_WB(MonthNum, BinNum) = 0
+            Next
             For Counter = 1 To MonthStop(MonthNum)
 
                 If (Variables.DBOp_Month(MonthNum, Counter) > -200 And Variables.DBOp_Month(MonthNum, Counter) < 30) Then
                     Variables.Monthly_DB(MonthNum, 30) = Variables.Monthly_DB(MonthNum, 30) + 1
-                ElseIf (Variables.DBOp(Counter) >= 119 And Variables.DBOp(Counter) < 200) Then
+                ElseIf (Variables.DBOp_Month(MonthNum, Counter) >= 119 And Variables.DBOp_Month(MonthNum, Counter) < 200) Then
                     Variables.Monthly_DB(MonthNum, 120) = Variables.Monthly_DB(MonthNum, 120) + 1
                 End If
 
@@ -319,7 +324,7 @@ Public Class frm_CallSchedule
 
                 If (Variables.WBOp_Month(MonthNum, Counter) > -200 And Variables.WBOp_Month(MonthNum, Counter) < 30) Then
                     Variables.Monthly_WB(MonthNum, 30) = Variables.Monthly_WB(MonthNum, 30) + 1
-                ElseIf (Variables.WBOp(Counter) >= 119 And Variables.WBOp(Counter) < 200) Then
+                ElseIf (Variables.WBOp_Month(MonthNum, Counter) >= 119 And Variables.WBOp_Month(MonthNum, Counter) < 200) Then
                     Variables.Monthly_WB(MonthNum, 120) = Variables.Monthly_WB(MonthNum, 120) + 1
                 End If
 
