@@ -182,7 +182,7 @@ Public Class frm_CallTower_V21
             ' Sweeps the fan fraction from 0 to 1.0 in 21 steps of 0.05 and keeps the step whose
             ' modelled approach lies closest to the wanted one; the first entry always replaces
             ' the 1000 starting value.
-            If ApproachDiff < MinApproachDiff Or ApproachDiff > 100 Then
+            If ApproachDiff < MinApproachDiff Or Counter = 0 Then
                 MinApproachDiff = ApproachDiff
                 PercentFanPowerForMinDiff = FreeCoolingDeltaTemp
             End If
