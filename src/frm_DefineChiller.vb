@@ -185,6 +185,9 @@ Public Class frm_DefineChiller
         Curpath = System.IO.Directory.GetCurrentDirectory()
         directoryPath = Curpath & "\USERCHILLER\"
         dirInfo = New IO.DirectoryInfo(directoryPath)
+        If Not dirInfo.Exists Then
+            Exit Sub
+        End If
         'assign full name to files
         files = dirInfo.GetFiles("*.txt") ' Only *.txt filter.
 
