@@ -51,10 +51,18 @@ Public Class frm_FreeCooling
     End Sub
 
     Private Sub cmd_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_OK.Click
-        ' Closing requires only that a Yes/No answer has been stored.
+        ' Closing requires that a Yes/No answer has been stored and, for "Yes", that an
+        ' approach temperature is shown; the shown value is stored in HEXTemp.
         If HEX_YN = "" Then
             MsgBox("Heat exchanger required?")
             Exit Sub
+        End If
+        If HEX_YN = "Yes" Then
+            If Not IsNumeric(cbo_HEXTemp.Text) Then
+                MsgBox("Heat exchanger approach temperature?")
+                Exit Sub
+            End If
+            HEXTemp = CSng(cbo_HEXTemp.Text)
         End If
 
         Me.Close()
