@@ -248,6 +248,7 @@ Partial Public Class frm_InputNew
                 tempcont = "cbo_FLE" & Chiller
                 found = Me.Controls.Find(tempcont, True)
                 Compcont = DirectCast(found(0), ComboBox)
+                Compcont.Items.Clear()
                 Compcont.Items.Add(EfficiencyData(Chiller - 1, 7))
                 Compcont.Text = EfficiencyData(Chiller - 1, 7)
             End If
@@ -339,8 +340,8 @@ Partial Public Class frm_InputNew
                 Me.fra_WaterCooled.Visible = True
             End If
             Me.fra_Basics.Enabled = False
+            Me.cbo_CHWT.Enabled = False
         End If
-        Me.cbo_CHWT.Enabled = False
     End Sub
 
     Private Sub cbo_OADT_DropDown1(sender As Object, e As System.EventArgs) Handles cbo_OADT.DropDown
