@@ -39,9 +39,12 @@ Partial Public Class frm_Input
         ' The path depends on the process working directory, not on where the program file sits.
         DirectoryPath = Directory.GetCurrentDirectory
         SourceDirectory = New DirectoryInfo(DirectoryPath + "\USERCHILLER\")
-        ' The USERCHILLER folder must exist, or GetFiles throws. An empty folder gives an empty
-        ' list.
-        compFiles = SourceDirectory.GetFiles("*.txt")
+        ' A missing or empty USERCHILLER folder gives an empty list.
+        If SourceDirectory.Exists Then
+            compFiles = SourceDirectory.GetFiles("*.txt")
+        Else
+            compFiles = New FileInfo() {}
+        End If
 
         For Each aFile In compFiles
             CustomChiller = (DirectoryPath + "\USERCHILLER\" + aFile.Name)
@@ -222,6 +225,7 @@ skip1000:
 
         Catch
             MsgBox("File Reading Error")
+            Exit Sub
         End Try
 
         Dim cbotest As String
