@@ -105,7 +105,7 @@ Partial Public Class frm_LoadSchedule
 
         End If
 
-        If SavedData_YN = "Yes" Then
+        If SavedData_YN = "Yes" Or RerunningFromOutput = True Then
             Part1 = "000"
             Part2 = "000"
 

@@ -92,9 +92,9 @@ Partial Public Class frm_LoadScheduleNew
             Next
         End If
 
-        ' Saved values are shown for the current chiller only. Each month and load level maps to
-        ' one box by name.
-        If SavedData_YN = "Yes" Then
+        ' Saved or previously entered values are shown for the current chiller only. Each month
+        ' and load level maps to one box by name.
+        If SavedData_YN = "Yes" Or RerunningFromOutput = True Then
             Dim LoadIncrement As String = "000"
             Dim MonthString As String = "000"
             For i = 0 To 11
