@@ -598,7 +598,9 @@ Public Class frm_OpSchedule
             ' the screen cannot be left with answers OK has not checked.
             cmd_LoadSchedule.Visible = False
             cmd_Output.Visible = False
-            cmd_ScheduleInfo_OK.Visible = False
+            lbl_Chiller_YN.Visible = cbo_Month_YN.Text <> "" And NC > 1
+            cbo_Chiller_YN.Visible = lbl_Chiller_YN.Visible
+            cmd_ScheduleInfo_OK.Visible = cbo_Month_YN.Text <> "" And (NC <= 1 Or cbo_Chiller_YN.Text <> "")
         ElseIf Hvac_YN = "Yes" Then
             lbl_Month_YN.Visible = False
             cbo_Month_YN.Visible = False
