@@ -66,16 +66,20 @@ Public Class frm_OpScheduleNew
         If Hvac_YN = "No" Then
             lbl_Month_YN.Visible = True
             cbo_Month_YN.Visible = True
-            ' Answering No hides both forward buttons, so the month question must be answered and
-            ' OK pressed again.
+            ' Answering No hides the forward buttons until OK is pressed again; OK shows once the
+            ' month question, and with several chillers the chiller question, hold answers.
             cmd_LoadSchedule.Visible = False
-            cmd_ScheduleInfo_OK.Visible = False
+            lbl_Chiller_YN.Visible = cbo_Month_YN.Text <> "" And NC > 1
+            cbo_Chiller_YN.Visible = lbl_Chiller_YN.Visible
+            cmd_ScheduleInfo_OK.Visible = cbo_Month_YN.Text <> "" And (NC <= 1 Or cbo_Chiller_YN.Text <> "")
+            cmd_Output.Visible = False
 
         ElseIf Hvac_YN = "Yes" Then
             lbl_Month_YN.Visible = False
             cbo_Month_YN.Visible = False
             lbl_Chiller_YN.Visible = False
             cbo_Chiller_YN.Visible = False
+            cmd_LoadSchedule.Visible = False
             cmd_ScheduleInfo_OK.Visible = True
 
         End If
