@@ -44,9 +44,9 @@ Partial Public Class frm_Output
                 ' kept for the window header.
                 Dim lastbackslash As Integer = destinationFile.LastIndexOf("\")
                 Dim FileName_Temp1 As String = destinationFile.Substring(lastbackslash + 1)
-                ' Substring throws when the bare name is shorter than 4 characters. The Catch
-                ' below then shows the write error and nothing is copied.
-                Dim FileName_Temp As String = FileName_Temp1.Substring((FileName_Temp1.Length) - 4, 4)
+                ' A bare name shorter than 4 characters is compared whole, so it never matches
+                ' ".txt".
+                Dim FileName_Temp As String = If(FileName_Temp1.Length >= 4, FileName_Temp1.Substring((FileName_Temp1.Length) - 4, 4), FileName_Temp1)
                 ' The comparison is case-sensitive. "results.txt" becomes "results.txt" and
                 ' "results" becomes "results.txt", so a lowercase ".txt" is never doubled.
                 If FileName_Temp = ".txt" Then
@@ -158,7 +158,7 @@ Partial Public Class frm_Output
                     If Old_FLE(g) > 10 Then
                         Stmt = "Old_FLE (" & CStr(g) & ") / 1.000"
                         sw.WriteLine(Stmt & "," & (Old_FLE(g) / 1.0))
-                    ElseIf Old_FLE(g) < 10 Then
+                    Else
                         Stmt = "Old_FLE (" & CStr(g) & ")"
                         sw.WriteLine(Stmt & "," & Old_FLE(g))
                     End If
