@@ -6,11 +6,11 @@ Public Class frm_SavingsGraphic
         ' Series 0, 1 and 2 are Chiller, Pump and Tower in designer order; x values 1 to 3 give
         ' each bar its own slot.
         EnergyGraph.Series(0).Points.AddXY(1, Format(ChillerEnergyTotal_Old, "#,##0"))
-        CostGraph.Series(0).Points.AddXY(1, FormatCurrency(ChillerEnergyTotal_Old * ElecCost, 0))
+        CostGraph.Series(0).Points.AddXY(1, Math.Round(ChillerEnergyTotal_Old * ElecCost, 0))
         EnergyGraph.Series(1).Points.AddXY(2, Format(PumpEnergyTotal_Old, "#,##0"))
-        CostGraph.Series(1).Points.AddXY(2, FormatCurrency(PumpEnergyTotal_Old * ElecCost, 0))
+        CostGraph.Series(1).Points.AddXY(2, Math.Round(PumpEnergyTotal_Old * ElecCost, 0))
         EnergyGraph.Series(2).Points.AddXY(3, Format(xTowerEnergyTotal_Old, "#,##0"))
-        CostGraph.Series(2).Points.AddXY(3, FormatCurrency(xTowerEnergyTotal_Old * ElecCost, 0))
+        CostGraph.Series(2).Points.AddXY(3, Math.Round(xTowerEnergyTotal_Old * ElecCost, 0))
 
     End Sub
 
