@@ -18,20 +18,20 @@ Public Class frm_SavingsGraphicNew
         ' Series indexes follow the designer's Add order: chiller, pump, tower, each current then
         ' proposed. X values 1 to 6 give each bar its own slot.
         EnergyGraph.Series(1).Points.AddXY(2, Format(ChillerkWhTotal, "#,##0"))
-        CostGraph.Series(0).Points.AddXY(1, FormatCurrency(ChillerEnergyTotal_Old * ElecCost, 0))
-        CostGraph.Series(1).Points.AddXY(2, FormatCurrency(ChillerkWhTotal * ElecCost, 0))
+        CostGraph.Series(0).Points.AddXY(1, Math.Round(ChillerEnergyTotal_Old * ElecCost, 0))
+        CostGraph.Series(1).Points.AddXY(2, Math.Round(ChillerkWhTotal * ElecCost, 0))
 
         'Pump points
         EnergyGraph.Series(2).Points.AddXY(3, Format(PumpEnergyTotal_Old, "#,##0"))
         EnergyGraph.Series(3).Points.AddXY(4, Format(PumpEnergyTotal, "#,##0"))
-        CostGraph.Series(2).Points.AddXY(3, FormatCurrency(PumpEnergyTotal_Old * ElecCost, 0))
-        CostGraph.Series(3).Points.AddXY(4, FormatCurrency(PumpEnergyTotal * ElecCost, 0))
+        CostGraph.Series(2).Points.AddXY(3, Math.Round(PumpEnergyTotal_Old * ElecCost, 0))
+        CostGraph.Series(3).Points.AddXY(4, Math.Round(PumpEnergyTotal * ElecCost, 0))
 
         'Tower points
         EnergyGraph.Series(4).Points.AddXY(5, Format(xTowerEnergyTotal_Old, "#,##0"))
         EnergyGraph.Series(5).Points.AddXY(6, Format(xTowerEnergyTotal, "#,##0"))
-        CostGraph.Series(4).Points.AddXY(5, FormatCurrency(xTowerEnergyTotal_Old * ElecCost, 0))
-        CostGraph.Series(5).Points.AddXY(6, FormatCurrency(xTowerEnergyTotal * ElecCost, 0))
+        CostGraph.Series(4).Points.AddXY(5, Math.Round(xTowerEnergyTotal_Old * ElecCost, 0))
+        CostGraph.Series(5).Points.AddXY(6, Math.Round(xTowerEnergyTotal * ElecCost, 0))
 
     End Sub
 
