@@ -308,8 +308,8 @@ Public Class frm_SavingsMeasures
                 lbl_HEX_YN.Visible = True
                 cbo_HEX_YN.Visible = True
                 ' Each time free cooling turns on, HEXTemp goes back to 0; cbo_HEXTemp raises its
-                ' event only when the selected index changes, so the approach already shown is not
-                ' stored again until a different one is picked.
+                ' event only when the selected index changes, so the approach already shown is
+                ' stored again when a heat exchanger is chosen.
                 HEXTemp = 0
             Else
                 lbl_HEX_YN.Visible = False
@@ -333,6 +333,9 @@ Public Class frm_SavingsMeasures
                 lbl_HEXTemp1.Visible = True
                 lbl_HEXTemp2.Visible = True
                 cbo_HEXTemp.Visible = True
+                If cbo_HEXTemp.Text <> "" Then
+                    HEXTemp = cbo_HEXTemp.Text
+                End If
             Else
                 lbl_HEXTemp1.Visible = False
                 lbl_HEXTemp2.Visible = False
@@ -552,9 +555,7 @@ Public Class frm_SavingsMeasures
     End Sub
 
     Private Sub cbo_ProposedCWT_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_ProposedCWT.SelectedIndexChanged
-        ' CWT changes as soon as a value is picked, even if the user then leaves by Go Back to
-        ' Output.
-        CWT = cbo_ProposedCWT.Text
+        ' CWT is taken from this list by cmd_InputNew while the list is visible.
     End Sub
 
     Private Sub cbo_VSDCHWPump_YN_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo_VSDCHWPump_YN.SelectedIndexChanged
