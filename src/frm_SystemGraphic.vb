@@ -572,7 +572,6 @@ Public Class frm_SystemGraphic
     End Function
 
     Private Sub frm_SystemGraphic_Paint1(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim pen As Pen = New Pen(Color.Black, 5)
 
     End Sub
 End Class
