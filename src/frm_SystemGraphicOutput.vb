@@ -583,7 +583,6 @@ Public Class frm_SystemGraphicOutput
 
     Private Sub frm_SystemGraphic_Paint1(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
 
-        Dim F_LinePen As New Pen(Color.Black, 5)
 
     End Sub
 
