@@ -41,11 +41,11 @@ Public Class frm_WeatherUpload
             Exit Sub
         End If
         tempfilename = OpenFileDialogWeather.FileName
-        Dim textfilelines = File.ReadAllLines(tempfilename)
 
         Dim counter As Integer = 0
         Dim lineContents As String()
         Try
+            Dim textfilelines = File.ReadAllLines(tempfilename)
             For Each line In textfilelines        'read the line one by one
                 counter = counter + 1
                 ' Reading stops at 8760 lines, one year of hours; any further lines are ignored.
@@ -67,6 +67,7 @@ Public Class frm_WeatherUpload
             cmd_UploadFile.Visible = True
             txt_Status.Text = "File OK, Please Name the Location"
         Catch
+            cmd_UploadFile.Visible = False
             MsgBox("File Reading Error")
             Exit Sub
         End Try
@@ -80,11 +81,11 @@ Public Class frm_WeatherUpload
             Exit Sub
         End If
         tempfilename = OpenFileDialogWeather.FileName
-        Dim textfilelines = File.ReadAllLines(tempfilename)
 
         Dim counter As Integer = 0
         Dim lineContents As String()
         Try
+            Dim textfilelines = File.ReadAllLines(tempfilename)
             For Each line In textfilelines        'read the line one by one
                 counter = counter + 1
                 If counter > 8760 Then            'array exceed the length
@@ -104,6 +105,7 @@ Public Class frm_WeatherUpload
             ' two-file mode.
             DBread = True
         Catch
+            DBread = False
             MsgBox("File DB Reading Error")
             Exit Sub
         End Try
@@ -117,11 +119,11 @@ Public Class frm_WeatherUpload
             Exit Sub
         End If
         tempfilename = OpenFileDialogWeather.FileName
-        Dim textfilelines = File.ReadAllLines(tempfilename)
 
         Dim counter As Integer = 0
         Dim lineContents As String()
         Try
+            Dim textfilelines = File.ReadAllLines(tempfilename)
             For Each line In textfilelines        'read the line one by one
                 counter = counter + 1
                 If counter > 8760 Then            'array exceed the length
@@ -139,6 +141,7 @@ Public Class frm_WeatherUpload
             txt_Status.Text = "File WB OK"
             WBread = True
         Catch
+            WBread = False
             MsgBox("File WB Reading Error")
             Exit Sub
         End Try
@@ -152,6 +155,13 @@ Public Class frm_WeatherUpload
             MsgBox("Please Name the Weather File")
             Exit Sub
         End If
+
+        For Each orilocation As String In OriginalLocations  'not allowed to replace the original locations
+            If StrComp(orilocation, txt_LocationName.Text, CompareMethod.Text) = 0 Then
+                MsgBox("Original locations can not be replaced")
+                Exit Sub
+            End If
+        Next
 
         ' Combined mode sets neither flag, so the both-files check applies only to two-file mode.
         If rdb_DBWBSeparate.Checked = True Then
