@@ -107,6 +107,34 @@ Public Class InputTests
     End Sub
 
     <Test>
+    Public Sub UploadKeepsOriginalLocationsAndAFileThatFailsToRead()
+        Dim Good = Path.Combine(Directory.GetCurrentDirectory(), "good.txt")
+        File.WriteAllLines(Good, Enumerable.Range(1, 8760).Select(Function(Hour) "70" & vbTab & "60"))
+        Dim Bad = Path.Combine(Directory.GetCurrentDirectory(), "bad.txt")
+        File.WriteAllLines(Bad, {"71" & vbTab & "61", "72"})
+        Dim Original = Path.Combine("WEATHER", "FL Miami.txt")
+        File.WriteAllText(Original, "as shipped")
+        Forms.frm_Input.Show()
+        Settle()
+        Forms.frm_Input.cmd_WeatherUpload.PerformClick()
+        Settle()
+        Dim Upload = Forms.frm_WeatherUpload
+        ClickOn(Upload.rdb_DBWBCombined)
+        PickFile = Good
+        Upload.cmd_SelectFile.PerformClick()
+        Settle()
+        Upload.txt_LocationName.Text = "FL Miami"
+        Upload.cmd_UploadFile.PerformClick()
+        Assert.That(File.ReadAllText(Original), [Is].EqualTo("as shipped"))
+
+        PickFile = Bad
+        Upload.cmd_SelectFile.PerformClick()
+        Settle()
+        Assert.That(Messages, Has.Member("File Reading Error"))
+        Assert.That(Upload.cmd_UploadFile.Visible, [Is].False)
+    End Sub
+
+    <Test>
     Public Sub DefinedChillerIsPlottedSavedAndOfferedAsACompressor()
         Dim Input = Forms.frm_Input
         Input.Show()

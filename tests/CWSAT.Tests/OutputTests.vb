@@ -125,4 +125,13 @@ Public Class OutputTests
         Assert.That(Forms.frm_HelpOutput.TextBox1.Text, Does.StartWith("Output Screen"))
     End Sub
 
+    <Test>
+    Public Sub NaturalGasEngineCurveMeetsItsDesignEfficiencyAtFullLoad()
+        EnterSystem("Water-Cooled", 1, Compressor:="NG Engine")
+        EnterSchedules()
+        Assert.That(Forms.frm_Output.Visible, [Is].True)
+        Dim FullLoad = EfficiencyData(0, 1) + EfficiencyData(0, 2) + EfficiencyData(0, 3) + EfficiencyData(0, 4) + EfficiencyData(0, 5) + EfficiencyData(0, 6)
+        Assert.That(FullLoad, [Is].EqualTo(EfficiencyData(0, 7)).Within(0.01))
+    End Sub
+
 End Class

@@ -88,4 +88,17 @@ Public Class ProposedTests
         Assert.That(Forms.frm_InputNew.Visible, [Is].True)
     End Sub
 
+    <Test>
+    Public Sub FreeCoolingWithAHeatExchangerTakesTheApproachShown()
+        EnterSystem("Water-Cooled", 1)
+        EnterSchedules()
+        Forms.frm_Output.cmd_Savings.PerformClick()
+        Settle()
+        Dim Measures = Forms.frm_SavingsMeasures
+        Choose(Measures.cbo_FreeCool_YN, "Yes")
+        Choose(Measures.cbo_HEX_YN, "Yes")
+        Assert.That(Measures.cbo_HEXTemp.Text, [Is].EqualTo("10"))
+        Assert.That(HEXTemp, [Is].EqualTo(10))
+    End Sub
+
 End Class

@@ -110,14 +110,14 @@ Public MustInherit Class Screens
 
     ''' <summary>
     ''' Enters a current system on the Input Screen as a user does: the sample location, the
-    ''' cooling type, centrifugal (water-cooled) or reciprocating (air-cooled) chillers of 200 tons
-    ''' with unknown full-load efficiency, a tower of 500 tons and constant-speed pumps, then goes
+    ''' cooling type, centrifugal (water-cooled) or reciprocating (air-cooled) chillers, or the
+    ''' compressor given, of 200 tons with unknown full-load efficiency, a tower of 500 tons and constant-speed pumps, then goes
     ''' on to the Operating Schedule.
     ''' </summary>
-    Protected Sub EnterSystem(Cool As String, Chillers As Integer, Optional Location As String = "Sample")
+    Protected Sub EnterSystem(Cool As String, Chillers As Integer, Optional Location As String = "Sample", Optional Compressor As String = Nothing)
         Dim Input = EnterPlant(Cool, Chillers, Location)
         For Chiller = 1 To Chillers
-            Choose(CType(Input.Controls.Find("cbo_Compressor" & Chiller, True)(0), ComboBox), If(Cool = "Water-Cooled", "Centrifugal", "Reciprocating"))
+            Choose(CType(Input.Controls.Find("cbo_Compressor" & Chiller, True)(0), ComboBox), If(Compressor, If(Cool = "Water-Cooled", "Centrifugal", "Reciprocating")))
             Choose(CType(Input.Controls.Find("cbo_FLE_YN" & Chiller, True)(0), ComboBox), "No")
             Choose(CType(Input.Controls.Find("cbo_Capacity" & Chiller, True)(0), ComboBox), "200")
             Choose(CType(Input.Controls.Find("cbo_Age" & Chiller, True)(0), ComboBox), "5")
@@ -172,10 +172,10 @@ Public MustInherit Class Screens
     End Function
 
     ''' <summary>
-    ''' Weekdays 0800 to 1700 in every month, the same load for all months and chillers: half the
-    ''' hours at 50 % load and half at 70 %. Then the Output Screen.
+    ''' Weekdays 0800 to 1700 in every month, the same load for all months and chillers; on to the
+    ''' Load Schedule.
     ''' </summary>
-    Protected Sub EnterSchedules()
+    Protected Sub EnterOperatingSchedule()
         Dim OpSchedule = Forms.frm_OpSchedule
         OpSchedule.cmd_Weekly1.PerformClick()
         OpSchedule.cmd_Monthly1.PerformClick()
@@ -185,6 +185,14 @@ Public MustInherit Class Screens
         OpSchedule.cmd_ScheduleInfo_OK.PerformClick()
         OpSchedule.cmd_LoadSchedule.PerformClick()
         Settle()
+    End Sub
+
+    ''' <summary>
+    ''' The operating schedule above, and half the hours at 50 % load and half at 70 %. Then the
+    ''' Output Screen.
+    ''' </summary>
+    Protected Sub EnterSchedules()
+        EnterOperatingSchedule()
         Dim LoadSchedule = Forms.frm_LoadSchedule
         Enter(LoadSchedule.txt_Time_10000, "0")
         Enter(LoadSchedule.txt_Time_05000, "50")
