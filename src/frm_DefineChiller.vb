@@ -208,8 +208,7 @@ Public Class frm_DefineChiller
         ExitYN = MsgBox("Are you sure you want to delete the chiller " & lst_Chillers.SelectedItem & " ?", MsgBoxStyle.YesNo)
 
         Try
-            ' 6 is the Yes result.
-            If ExitYN = 6 Then
+            If ExitYN = vbYes Then
                 Dim dirpath As String
                 Dim Curpath As String
                 Curpath = System.IO.Directory.GetCurrentDirectory()

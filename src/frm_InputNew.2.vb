@@ -293,9 +293,9 @@ Partial Public Class frm_InputNew
 
     Private Sub cmd_Exit_Click1(sender As System.Object, e As System.EventArgs) Handles cmd_Exit.Click
         ExitYN = MsgBox("Are you sure you want to exit the program? (You may want to save your data; if so, proceed to the Output screen to do so.)", MsgBoxStyle.YesNo)
-        ' 6 is the MsgBoxResult.Yes value. End stops the process at once, without running form
-        ' closing handlers, so unsaved data is lost.
-        If ExitYN = 6 Then
+        ' End stops the process at once, without running form closing handlers, so unsaved data
+        ' is lost.
+        If ExitYN = vbYes Then
             End
         End If
     End Sub

@@ -191,9 +191,8 @@ Partial Public Class frm_LoadScheduleNew
 
     Private Sub cmd_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Exit.Click
         ExitYN = MsgBox("Are you sure you want to exit the program? (You may want to save your data; if so, proceed to the Output screen to do so.)", MsgBoxStyle.YesNo)
-        ' 6 is the Yes result of MsgBox. End stops the program at once, without form closing
-        ' events.
-        If ExitYN = 6 Then
+        ' End stops the program at once, without form closing events.
+        If ExitYN = vbYes Then
             End
         End If
     End Sub

@@ -47,9 +47,8 @@ Public Class frm_OpScheduleNew
 
     Private Sub cmd_Exit_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Exit.Click
         ExitYN = MsgBox("Are you sure you want to exit the program? (You may want to save your data; if so, proceed to the Output screen to do so.)", MsgBoxStyle.YesNo)
-        ' MsgBox returns 6 for Yes. End stops the program at once without closing forms, so
-        ' unsaved data is lost.
-        If ExitYN = 6 Then
+        ' End stops the program at once without closing forms, so unsaved data is lost.
+        If ExitYN = vbYes Then
             End
         Else : End If
     End Sub
