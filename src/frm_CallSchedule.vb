@@ -23,7 +23,6 @@ Public Class frm_CallSchedule
     Private Sub frm_CallSchedule_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim currentDirectory As String = System.IO.Directory.GetCurrentDirectory()
 
         ' Must run before the weather export, which writes these hourly arrays.
         LoadWeatherData8760()

@@ -102,7 +102,6 @@ Public Class frm_CallTower_V21
         Dim MinApproachDiff As Single = 1000
         Dim Counter As Single
         Dim FreeCoolingDeltaTemp As Single = 0
-        Dim DeltaTFC As Single = 1
         Dim DeltaTCT As Single = 0.05
         Dim TApproach As Single
         Dim TRange As Single
@@ -352,7 +351,6 @@ Public Class frm_CallTower_V21
         Return Approach
     End Function
     Private Sub ExportTower8760LoadProfileToTextFile()
-        Dim FileNum As Integer = 1
         Dim OutFileName As String = "OUTTOWER8760LOADPROFILE"
         Dim PathName As String = System.IO.Directory.GetCurrentDirectory
         Try

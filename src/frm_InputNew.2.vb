@@ -210,8 +210,6 @@ Partial Public Class frm_InputNew
                 Dim ScrewYes = DirectCast(found(0), RadioButton)
                 ScrewYes.Checked = True
             End If
-            Dim ComboCont1 = Compcont.Name
-            Dim ComboCont1Text = cbo_Compressor1.Text
 
             tempcont = "cbo_FLE_YN" & Chiller
             found = Me.Controls.Find(tempcont, True)
@@ -219,7 +217,6 @@ Partial Public Class frm_InputNew
             Compcont.Items.Clear()
             Compcont.Items.Add(FLE_YN(Chiller - 1))
             Compcont.Text = FLE_YN(Chiller - 1)
-            ComboCont1 = Compcont.Name
 
             tempcont = "cbo_Capacity" & Chiller
             found = Me.Controls.Find(tempcont, True)

@@ -256,8 +256,6 @@ skip1000:
         a.Items.Clear()
 
         a.Items.Add(CustomFLE(ChillerNum - 1))
-        Dim test As Single
-        test = CustomFLE(ChillerNum - 1)
 
         a.Text = CustomFLE(ChillerNum - 1)
 

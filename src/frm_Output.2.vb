@@ -77,7 +77,6 @@ Partial Public Class frm_Output
         Dim File As String
         Dim k As Integer
         Dim l As Integer
-        Dim m As Integer
         Dim n As Integer
         Dim DataFilePath As String
         Dim Stmt As String
