@@ -89,17 +89,17 @@ Partial Public Class frm_LoadSchedule
                 ' their values when the form reloads for the next one. The default puts 100% of
                 ' the time in the 100% band and 0 in the rest, so each month totals 100.
                 For Time = 0 To 11
-                    Time_0(i, Time) = CSng("0")
-                    Time_10(i, Time) = CSng("0")
-                    Time_20(i, Time) = CSng("0")
-                    Time_30(i, Time) = CSng("0")
-                    Time_40(i, Time) = CSng("0")
-                    Time_50(i, Time) = CSng("0")
-                    Time_60(i, Time) = CSng("0")
-                    Time_70(i, Time) = CSng("0")
-                    Time_80(i, Time) = CSng("0")
-                    Time_90(i, Time) = CSng("0")
-                    Time_100(i, Time) = CSng("100")
+                    Time_0(i, Time) = 0
+                    Time_10(i, Time) = 0
+                    Time_20(i, Time) = 0
+                    Time_30(i, Time) = 0
+                    Time_40(i, Time) = 0
+                    Time_50(i, Time) = 0
+                    Time_60(i, Time) = 0
+                    Time_70(i, Time) = 0
+                    Time_80(i, Time) = 0
+                    Time_90(i, Time) = 0
+                    Time_100(i, Time) = 100
                 Next
             Next
 
