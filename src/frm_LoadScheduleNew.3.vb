@@ -6,7 +6,7 @@ Partial Public Class frm_LoadScheduleNew
     ''' and chiller details, sets defaults for chillers not yet entered, and fills the boxes from
     ''' saved data.
     ''' </summary>
-    Private Sub frm_LoadSchedule_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_LoadScheduleNew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim NumMonth As Integer
         Dim textboxes() As Control
         Dim tbname As String

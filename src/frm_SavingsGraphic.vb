@@ -14,7 +14,7 @@ Public Class frm_SavingsGraphic
 
     End Sub
 
-    Private Sub EnergyGraph_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub StyleCharts(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'Turn off the major grid
         EnergyGraph.ChartAreas(0).AxisX.MajorGrid.Enabled = False
         EnergyGraph.ChartAreas(0).AxisY.MajorGrid.Enabled = False

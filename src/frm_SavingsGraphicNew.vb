@@ -36,9 +36,9 @@ Public Class frm_SavingsGraphicNew
     End Sub
 
     ''' <summary>
-    ''' This handles the form's Load, not a chart event, and styles both charts.
+    ''' Styles both charts when the form loads.
     ''' </summary>
-    Private Sub EnergyGraph_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub StyleCharts(sender As Object, e As EventArgs) Handles MyBase.Load
         'Hide X and Y Gridlines
         EnergyGraph.ChartAreas(0).AxisX.MajorGrid.Enabled = False
         EnergyGraph.ChartAreas(0).AxisY.MajorGrid.Enabled = False

@@ -581,7 +581,7 @@ Public Class frm_SystemGraphicOutput
 
     End Function
 
-    Private Sub frm_SystemGraphic_Paint1(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub frm_SystemGraphicOutput_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
 
 
     End Sub
