@@ -285,7 +285,6 @@ Public Class frm_CallSchedule
 
         ExportSystemOperationToTextFile()
 
-        OldStop = 0
         For MonthNum = 0 To 11
             OldStop = 0
             For HourNum = 1 To 24
