@@ -7,13 +7,7 @@ Public Class ScheduleTests
         Variables.NC = 1
         Dim OpSchedule = Forms.frm_OpSchedule
         OpSchedule.Show()
-        OpSchedule.cmd_Weekly1.PerformClick()
-        OpSchedule.cmd_Monthly1.PerformClick()
-        Choose(OpSchedule.cbo_Hvac_YN, "No")
-        Choose(OpSchedule.cbo_Month_YN, "No")
-        OpSchedule.cmd_ScheduleInfo_OK.PerformClick()
-        OpSchedule.cmd_LoadSchedule.PerformClick()
-        Settle()
+        EnterOperatingSchedule()
 
         Assert.That(Variables.MonthHours(0), [Is].EqualTo(744))
         Assert.That(Variables.Start(1), [Is].EqualTo(800))
