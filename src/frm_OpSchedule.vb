@@ -727,6 +727,10 @@ Public Class frm_OpSchedule
 
     'OperatingSchedule fills the global variables
     Private Sub cmd_LoadSchedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_LoadSchedule.Click
+        If Start0 > Finish0 Or Start1 > Finish1 Or Start2 > Finish2 Or Start3 > Finish3 Or Start4 > Finish4 Or Start5 > Finish5 Or Start6 > Finish6 Then
+            MsgBox("Please provide a stopping time equal to or after the starting time.")
+            Exit Sub
+        End If
         OpScheduleVisited_YN = "YES"
         ' These fields change only in the change handlers, so the arrays hold the last accepted
         ' pick for each box. New arrays replace the old ones each time.
@@ -740,6 +744,10 @@ Public Class frm_OpSchedule
     End Sub
 
     Private Sub cmd_Output_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_Output.Click
+        If Start0 > Finish0 Or Start1 > Finish1 Or Start2 > Finish2 Or Start3 > Finish3 Or Start4 > Finish4 Or Start5 > Finish5 Or Start6 > Finish6 Then
+            MsgBox("Please provide a stopping time equal to or after the starting time.")
+            Exit Sub
+        End If
         OpScheduleVisited_YN = "YES"
         ' Same packing as cmd_LoadSchedule_Click; the two must stay in step.
         Start = {Start0, Start1, Start2, Start3, Start4, Start5, Start6}

@@ -22,6 +22,23 @@ Public Class ScheduleTests
     End Sub
 
     <Test>
+    Public Sub AStartMovedPastItsFinishIsNotHandedOn()
+        Variables.NC = 1
+        Dim OpSchedule = Forms.frm_OpSchedule
+        OpSchedule.Show()
+        OpSchedule.cmd_Weekly1.PerformClick()
+        Choose(OpSchedule.cbo_Start1, "1800")
+        OpSchedule.cmd_Monthly1.PerformClick()
+        Choose(OpSchedule.cbo_Hvac_YN, "No")
+        Choose(OpSchedule.cbo_Month_YN, "No")
+        OpSchedule.cmd_ScheduleInfo_OK.PerformClick()
+        OpSchedule.cmd_LoadSchedule.PerformClick()
+        Settle()
+        Assert.That(Messages, Has.Member("Please provide a stopping time equal to or after the starting time."))
+        Assert.That(Forms.frm_LoadSchedule.Visible, [Is].False)
+    End Sub
+
+    <Test>
     Public Sub AnsweringNoAgainKeepsTheOtherAnswersAndOffersOk()
         Variables.NC = 2
         Dim OpSchedule = Forms.frm_OpSchedule
